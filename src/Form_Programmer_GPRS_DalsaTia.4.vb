@@ -17,8 +17,6 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
 
         ComPortClose()
 
-        Application.Exit()
-
     End Sub
 
     ''' <summary>
@@ -42,6 +40,11 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         Call ReadSettings()
 
         TimerSerialPort.Interval = ComBufTime
+
+        ' A folder under My Documents is created on first run if it does not exist yet.
+        If Not My.Computer.FileSystem.DirectoryExists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Brirobex-bg Programmer_GPRS_DALSATIA") Then
+            My.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Brirobex-bg Programmer_GPRS_DALSATIA")
+        End If
 
         LoopCounter = 0
 
@@ -112,11 +115,6 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
 
         PasswordIndex = 4
 
-        ' A folder under My Documents is created on first run if it does not exist yet.
-        If Not My.Computer.FileSystem.DirectoryExists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Brirobex-bg Programmer_GPRS_DALSATIA") Then
-
-            My.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Brirobex-bg Programmer_GPRS_DALSATIA")
-        End If
 
 
     End Sub
