@@ -47,7 +47,8 @@ Public Class ExitTests
     Private Sub AssertLeftCleanlyWithSettingsSaved()
         Assert.True(Running.WaitForExit(20000), "the program did not end")
         Assert.Equal(0, Running.ExitCode)
-        Assert.Single(Directory.GetFiles(Path.Combine(Home, ".local", "share"), "user.config", SearchOption.AllDirectories))
+        Dim Saved As String = File.ReadAllText(Directory.GetFiles(Path.Combine(Home, ".local", "share"), "user.config", SearchOption.AllDirectories).Single())
+        Assert.Contains("<value>9999</value>", Saved)
     End Sub
 
     <Fact>
