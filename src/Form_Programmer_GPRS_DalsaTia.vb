@@ -178,6 +178,9 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Mono gives every TextBox a ContextMenu of its own, which it shows in place of the
+        ' ContextMenuStrip; without it, right-clicking the GPRS status opens its Clear Text menu.
+        TextBox_GPRSStatus.ContextMenu = Nothing
     End Sub
 
 End Class

@@ -30,10 +30,15 @@ Friend Class Answerer
     End Sub
 
     ''' <summary>Lets the program work until it has shown a message box with this text.</summary>
-    Public Sub WaitFor(ByVal Text As String, Optional ByVal Seconds As Integer = 30)
-        Dim Limit As Date = Now.AddSeconds(Seconds)
-        While Not Messages.Contains(Text)
-            Assert.True(Now < Limit, "No message box """ & Text & """; shown: " & String.Join(" | ", Messages))
+    Public Sub WaitFor(ByVal Text As String)
+        WaitUntil(Function() Messages.Contains(Text), "message box """ & Text & """")
+    End Sub
+
+    ''' <summary>Lets the program work until the condition holds.</summary>
+    Public Sub WaitUntil(ByVal Condition As Func(Of Boolean), ByVal What As String)
+        Dim Limit As Date = Now.AddSeconds(30)
+        While Not Condition()
+            Assert.True(Now < Limit, "No " & What & "; message boxes: " & String.Join(" | ", Messages))
             Application.DoEvents()
             Thread.Sleep(5)
         End While

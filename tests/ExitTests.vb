@@ -21,27 +21,20 @@ Public Class ExitTests
         Start.EnvironmentVariables.Remove("XDG_DATA_HOME")
         Start.EnvironmentVariables("MONO_IOMAP") = "all"
         Running = Process.Start(Start)
-        Xdotool("windowfocus --sync " & WaitForWindow(False) & " key Return")
+        FormTest.Xdotool("windowfocus --sync " & WaitForWindow(False) & " key Return")
         MainWindow = WaitForWindow(True)
     End Sub
 
     ''' <summary>The id of the program's visible window: the main window or a message box.</summary>
     Private Function WaitForWindow(ByVal Main As Boolean) As String
         For Tries As Integer = 1 To 300
-            For Each Id As String In Xdotool("search --onlyvisible --name ""^Programmer GPRS DalsaTia$""").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
-                If Xdotool("getwindowgeometry " & Id).Contains("x") AndAlso (Integer.Parse(Xdotool("getwindowgeometry " & Id).Split("x"c)(0).Split(" "c).Last()) > 600) = Main Then Return Id
+            For Each Id As String In FormTest.Xdotool("search --onlyvisible --name ""^Programmer GPRS DalsaTia$""").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+                Dim Width As String = Text.RegularExpressions.Regex.Match(FormTest.Xdotool("getwindowgeometry " & Id), "Geometry: (\d+)x").Groups(1).Value
+                If Width <> "" AndAlso (Integer.Parse(Width) > 600) = Main Then Return Id
             Next
             Thread.Sleep(100)
         Next
         Throw New TimeoutException("no window of the program")
-    End Function
-
-    Private Shared Function Xdotool(ByVal Arguments As String) As String
-        Using Tool As Process = Process.Start(New ProcessStartInfo("xdotool", Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim Output As String = Tool.StandardOutput.ReadToEnd()
-            Tool.WaitForExit()
-            Return Output
-        End Using
     End Function
 
     Private Sub AssertLeftCleanlyWithSettingsSaved()
@@ -53,9 +46,9 @@ Public Class ExitTests
 
     <Fact>
     Public Sub FileExitLeavesCleanlyAndSavesTheSettings()
-        Xdotool("windowfocus --sync " & MainWindow & " key alt+f")
+        FormTest.Xdotool("windowfocus --sync " & MainWindow & " key alt+f")
         Thread.Sleep(500)
-        Xdotool("key Up Return")
+        FormTest.Xdotool("key Up Return")
         AssertLeftCleanlyWithSettingsSaved()
     End Sub
 

@@ -33,8 +33,17 @@ Public MustInherit Class FormTest
         Return Main
     End Function
 
+    Friend Shared Function Xdotool(ByVal Arguments As String) As String
+        Using Tool As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim Output As String = Tool.StandardOutput.ReadToEnd()
+            Tool.WaitForExit()
+            Return Output
+        End Using
+    End Function
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Open.Close()
             Open.Dispose()
         Next
         If Boxes IsNot Nothing Then Boxes.Dispose()
