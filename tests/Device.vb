@@ -1,5 +1,3 @@
-Imports System.Diagnostics
-
 ''' <summary>
 ''' Runs the device stand-in (stubs/DeviceStandIn) as its own process, plugged in, and types status
 ''' lines on its input; Dispose ends its input, which stops and unplugs it.

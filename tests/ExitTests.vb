@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 Imports System.Runtime.InteropServices
 Imports System.Threading
 

@@ -34,7 +34,7 @@ Public MustInherit Class FormTest
     End Function
 
     Friend Shared Function Xdotool(ByVal Arguments As String) As String
-        Using Tool As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Using Tool As Process = Process.Start(New ProcessStartInfo("xdotool", Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Dim Output As String = Tool.StandardOutput.ReadToEnd()
             Tool.WaitForExit()
             Return Output

@@ -6,7 +6,6 @@
 '   operator NAME | signal 0-31 (99: none) | gprs 1-14 | message TEXT
 ' It stops, and unplugs, at the end of its input or on Ctrl+C.
 ' Options: --password TEXT (the device's password; none by default), --firmware VV (default 10).
-Imports System.Diagnostics
 Imports System.IO.Ports
 Imports System.Text
 Imports System.Threading
