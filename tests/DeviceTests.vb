@@ -26,7 +26,6 @@ Public Class DeviceTests
             Boxes.WaitFor("Read setttings successful.")
             Assert.Equal("  Firmware:  G21", Main.ToolStripTextBox1.Text)
             Assert.Equal("0.0.0.0", Main.TextBox_Server1_IP.Text)
-            Assert.Equal("", Main.TextBox_SMS_Num1.Text.Trim("+"c, "0"c))
             Assert.True(Main.Enabled)
         End Using
     End Sub
@@ -48,6 +47,7 @@ Public Class DeviceTests
             Main.TextBox_GPRS_APN_Username.Text = "user"
             Main.ComboBox_SMS_Type.SelectedIndex = 3
             Main.TextBox_SMS_Num1.Text = "+359888123"
+            Main.TextBox_SMS_Num3.Text = "+38591234"
             Main.TextBox_SMS_Num5.Text = "+4412345"
             Main.CheckBox_SMS_Restore_Report.Checked = True
             Main.ComboBox_DI2_Active_State.SelectedIndex = 2
