@@ -181,6 +181,9 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         ' Mono gives every TextBox a ContextMenu of its own, which it shows in place of the
         ' ContextMenuStrip; without it, right-clicking the GPRS status opens its Clear Text menu.
         TextBox_GPRSStatus.ContextMenu = Nothing
+        ' Mono lays the menu bar's firmware box out 0 px wide, from its TextBox's preferred width;
+        ' a minimum width keeps the whole firmware text in sight.
+        ToolStripTextBox1.TextBox.MinimumSize = New Size(150, 0)
     End Sub
 
 End Class

@@ -25,6 +25,8 @@ Public Class DeviceTests
             Main.ReadSettingsToolStripMenuItem.PerformClick()
             Boxes.WaitFor("Read setttings successful.")
             Assert.Equal("  Firmware:  G21", Main.ToolStripTextBox1.Text)
+            Dim Firmware = Main.ToolStripTextBox1
+            Assert.InRange(Firmware.Width, TextRenderer.MeasureText(Firmware.Text, Firmware.Font).Width, Integer.MaxValue)
             Assert.Equal("0.0.0.0", Main.TextBox_Server1_IP.Text)
             Assert.True(Main.Enabled)
         End Using
