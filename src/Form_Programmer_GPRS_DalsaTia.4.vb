@@ -61,6 +61,8 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                 ComPgm = WMIObject("DeviceID")
             End If
         Next
+        NewDeviceCollection.Dispose()
+        NewDeviceSearcher.Dispose()
 
         ErrStr = "USB Programmer not found !"
         ' With no programmer found the load stops here, before the port is configured or opened.
@@ -105,6 +107,11 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         Catch ex As Exception
             MsgBox("USB Programmer is busy ! ", MsgBoxStyle.Critical, Me.ProductName.ToString)
             FlagError = False
+            ' With the port closed nothing can be read or written, so the load stops here.
+            Button_Read_Setttings.Enabled = False
+            Button_Write_Settings.Enabled = False
+            Button_Write_Settings_whit_Password.Enabled = False
+            Exit Sub
         End Try
 
         Send_Message("0045W")

@@ -291,6 +291,8 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                 ComPgm = device("DeviceID")
             End If
         Next
+        collection.Dispose()
+        searcher.Dispose()
 
         strTemp = "USB Programmer not found !"
         If ComPortPGMCounter = 0 Then

@@ -9,6 +9,7 @@ Imports System.IO
 Namespace Global.System.Management
 
     Public Class ManagementObjectSearcher
+        Inherits ComponentModel.Component
 
         Private ReadOnly ClassName As String
 
@@ -33,6 +34,12 @@ Namespace Global.System.Management
 
     Public Class ManagementObjectCollection
         Inherits Collections.ObjectModel.Collection(Of ManagementObject)
+        Implements IDisposable
+
+        ''' <summary>Lets go of the instances found.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Clear()
+        End Sub
     End Class
 
     Public Class ManagementObject

@@ -14,8 +14,9 @@ Public Class DeviceTests
     <Fact>
     Public Sub StartSaysBusyWhenThePluggedInPortCannotBeOpened()
         PlugIn("gone", Path.Combine(Work, "gone"))
-        Start()
-        Assert.Equal("USB Programmer is busy ! ", Boxes.Messages.First())
+        Dim Main = Start()
+        Assert.Equal({"USB Programmer is busy ! "}, Boxes.Messages)
+        Assert.False(Main.Button_Read_Setttings.Enabled Or Main.Button_Write_Settings.Enabled Or Main.Button_Write_Settings_whit_Password.Enabled)
     End Sub
 
     <Fact>
