@@ -137,7 +137,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         If Not Result Then
             Dim T As String
             T = "Fields marked in red contain invalid data!"
-            MsgBox(T, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName.ToString)
+            MsgBox(T, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
         End If
         Return Result
     End Function
@@ -147,7 +147,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     ''' returns the result.
     ''' </summary>
     Public Function Parameter_Chk(ByVal TBox As System.Windows.Forms.TextBox, ByVal Lb As Windows.Forms.Label, ByVal Pattern As String) As Boolean
-        If Regex.IsMatch(TBox.Text.ToString(), Pattern) Then
+        If Regex.IsMatch(TBox.Text, Pattern) Then
             Parameter_Chk = True
             TBox.ForeColor = SystemColors.WindowText
             Lb.ForeColor = SystemColors.ControlText
@@ -162,7 +162,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     End Function
 
     Public Function Parameter_Chk_RadioButton(ByVal TBox As System.Windows.Forms.TextBox, ByVal Rb As Windows.Forms.RadioButton, ByVal Pattern As String) As Boolean
-        If Regex.IsMatch(TBox.Text.ToString(), Pattern) Then
+        If Regex.IsMatch(TBox.Text, Pattern) Then
             Parameter_Chk_RadioButton = True
             TBox.ForeColor = SystemColors.WindowText
             Rb.ForeColor = SystemColors.ControlText
@@ -296,13 +296,13 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
 
         strTemp = "USB Programmer not found !"
         If ComPortPGMCounter = 0 Then
-            MsgBox(strTemp, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName.ToString)
+            MsgBox(strTemp, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
             ComPortOpen = False
             Exit Function
         End If
         strTemp = "More than one USB Programmer connected !"
         If ComPortPGMCounter > 1 Then
-            MsgBox(strTemp, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName.ToString)
+            MsgBox(strTemp, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
             ComPortOpen = False
             Exit Function
         End If
@@ -329,7 +329,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         Catch ex As Exception
             ' Any failure to open, such as the port being held by another program, is reported as
             ' busy.
-            MsgBox("USB Programmer is busy ! ", vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName.ToString)
+            MsgBox("USB Programmer is busy ! ", vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
             ComPortOpen = False
         End Try
     End Function
@@ -556,7 +556,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                             ' Index 4 stops OkPassword from sending a trailing command.
                             PasswordIndex = 4
                             MsgB = "Communication error!"
-                            MsgBox(MsgB, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName.ToString)
+                            MsgBox(MsgB, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
                     End Select
                 Case 3
                     Select Case Letter
@@ -612,7 +612,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                         TimerSerialPort.Enabled = False
                         PasswordIndex = 4
                         Me.Enabled = True
-                        MsgBox("Read setttings successful.", vbInformation Or vbApplicationModal Or vbOKOnly, Me.ProductName.ToString)
+                        MsgBox("Read setttings successful.", vbInformation Or vbApplicationModal Or vbOKOnly, Me.ProductName)
                         Send_Message("0045W")
 
                     ElseIf Message = "W0032" Then
@@ -669,7 +669,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                         TimerSerialPort.Enabled = False
                         Me.Enabled = True
                         PasswordIndex = 4
-                        MsgBox("Write setttings successful.", vbInformation Or vbApplicationModal Or vbOKOnly, Me.ProductName.ToString)
+                        MsgBox("Write setttings successful.", vbInformation Or vbApplicationModal Or vbOKOnly, Me.ProductName)
                     End If
 
             End Select

@@ -21,7 +21,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                 COMPort.Write(ComBuf(PRdComBuf))
                 ComSendFlag = True
             Catch ex As Exception
-                MsgBox("Com Port error!", MsgBoxStyle.Critical, Me.ProductName.ToString)
+                MsgBox("Com Port error!", MsgBoxStyle.Critical, Me.ProductName)
                 Application.Exit()
                 Exit Sub
             End Try

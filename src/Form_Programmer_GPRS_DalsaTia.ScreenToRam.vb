@@ -274,7 +274,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
       TimerSerialPort.Enabled = False
       Me.Enabled = True
       Dim msg As String = "No device connected !"
-      MsgBox(msg, vbCritical + vbOKOnly, Me.ProductName.ToString)
+      MsgBox(msg, vbCritical + vbOKOnly, Me.ProductName)
     Else
       FlagSerPortTimer = False
     End If

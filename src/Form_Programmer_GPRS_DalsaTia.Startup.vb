@@ -67,7 +67,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         ErrStr = "USB Programmer not found !"
         ' With no programmer found the load stops here, before the port is configured or opened.
         If LoopCounter = 0 Then
-            MsgBox(ErrStr, MsgBoxStyle.Critical, Me.ProductName.ToString)
+            MsgBox(ErrStr, MsgBoxStyle.Critical, Me.ProductName)
             FlagError = False
             Exit Sub
         End If
@@ -76,7 +76,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         ' With several programmers ComPgm would point at whichever one WMI listed last, so the
         ' form refuses to pick one.
         If LoopCounter > 1 Then
-            MsgBox(ErrStr, MsgBoxStyle.Critical, Me.ProductName.ToString)
+            MsgBox(ErrStr, MsgBoxStyle.Critical, Me.ProductName)
             FlagError = False
             Exit Sub
         End If
@@ -105,7 +105,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
             Message = ""
 
         Catch ex As Exception
-            MsgBox("USB Programmer is busy ! ", MsgBoxStyle.Critical, Me.ProductName.ToString)
+            MsgBox("USB Programmer is busy ! ", MsgBoxStyle.Critical, Me.ProductName)
             FlagError = False
             ' With the port closed nothing can be read or written, so the load stops here.
             Button_Read_Setttings.Enabled = False
