@@ -8,14 +8,12 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     Public Function Settings_Chk() As Boolean
         Dim Pattern_Noemp As String
         Dim ValidateNumberString As String
-        Dim ValidateNumberStringRadioButton As String
         Dim Pattern_IP As String
         Dim Pattern_Server_Port As String
         Dim Pattern_PIN As String
         Dim Pattern_APN As String
         Dim Pattern_APN_User As String
         Dim Pattern_Dev_Number As String
-        Dim Pattern_String_Null As String
         Dim Pattern_String_Noempty As String
         Dim Pattern_String_Empty As String
         Dim Pattern_HEX2 As String
@@ -25,7 +23,6 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         'Accounts Number
         Pattern_Noemp = "^(([0-7]){0,3}[0-9A-J]$)"
         ValidateNumberString = "^(([0-9B-F]){1,4}$)"
-        ValidateNumberStringRadioButton = "^(([0-9A-F])$)"
         'for IP/Number
         Pattern_IP = "^((2[0-4]|1[0-9]|[1-9])?[0-9]|25[0-5])(\.((2[0-4]|1[0-9]|[1-9])?[0-9]|25[0-5]))" _
             & "(\.((2[0-4]|1[0-9]|[1-9])?[0-9]|25[0-5]))(\.((2[0-4]|1[0-9]|[1-9])?[0-9]|25[0-5]))$"
@@ -47,7 +44,6 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         ' Used for a domain whose radio button is not checked. A checked domain must use the 1–32
         ' character pattern.
         Pattern_String_Empty = "^(.{0,32}$)"
-        Pattern_String_Null = "^(.{0}$)"
         'for HEX 2 byte
         Pattern_HEX2 = "^(([0-9B-F]){2}$)"
         'for HEX 3 byte
@@ -135,9 +131,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
             Parameter_Chk(TextBox_Server2_Backup_Port, Label_Server2_Backup_Port, Pattern_Server_Port)
 
         If Not Result Then
-            Dim T As String
-            T = "Fields marked in red contain invalid data!"
-            MsgBox(T, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
+            MsgBox("Fields marked in red contain invalid data!", vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
         End If
         Return Result
     End Function
@@ -281,7 +275,6 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         Dim searcher As New ManagementObjectSearcher("Select * from Win32_SerialPort")
         collection = searcher.Get()
         Dim ComPortPGMCounter As Integer = 0
-        Dim strTemp As String
 
         For Each device In collection
             ' Exactly one port must match both the description and the first 21 characters of the
@@ -294,15 +287,13 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         collection.Dispose()
         searcher.Dispose()
 
-        strTemp = "USB Programmer not found !"
         If ComPortPGMCounter = 0 Then
-            MsgBox(strTemp, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
+            MsgBox("USB Programmer not found !", vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
             ComPortOpen = False
             Exit Function
         End If
-        strTemp = "More than one USB Programmer connected !"
         If ComPortPGMCounter > 1 Then
-            MsgBox(strTemp, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
+            MsgBox("More than one USB Programmer connected !", vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
             ComPortOpen = False
             Exit Function
         End If
@@ -392,13 +383,9 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         Dim XGPRSstat_m As String
         Dim Serv As Integer
         Dim value As Integer
-        Dim MsgB As String
-        Dim udp_port_srv As Integer
         Dim udp_port As Integer
-        Dim temp_int As Integer
         Dim check_sum As Integer
         Dim temp_byte As Integer
-        Dim i As Integer
         Dim j As Integer
 
 
@@ -555,8 +542,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                             ProgressBar1.Visible = False
                             ' Index 4 stops OkPassword from sending a trailing command.
                             PasswordIndex = 4
-                            MsgB = "Communication error!"
-                            MsgBox(MsgB, vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
+                            MsgBox("Communication error!", vbCritical Or vbApplicationModal Or vbOKOnly, Me.ProductName)
                     End Select
                 Case 3
                     Select Case Letter

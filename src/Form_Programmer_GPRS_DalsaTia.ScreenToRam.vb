@@ -273,8 +273,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
       PasswordIndex = 4
       TimerSerialPort.Enabled = False
       Me.Enabled = True
-      Dim msg As String = "No device connected !"
-      MsgBox(msg, vbCritical + vbOKOnly, Me.ProductName)
+      MsgBox("No device connected !", vbCritical + vbOKOnly, Me.ProductName)
     Else
       FlagSerPortTimer = False
     End If

@@ -28,9 +28,6 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         Dim LoopCounter As Integer
         Dim WMIObject As Management.ManagementObject
 
-        Dim FlagError As Boolean
-        Dim ErrStr As String
-
         ' This forces en-US culture on this thread, so culture-dependent number and text
         ' conversions here do not follow the Windows regional settings.
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
@@ -64,20 +61,16 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         NewDeviceCollection.Dispose()
         NewDeviceSearcher.Dispose()
 
-        ErrStr = "USB Programmer not found !"
         ' With no programmer found the load stops here, before the port is configured or opened.
         If LoopCounter = 0 Then
-            MsgBox(ErrStr, MsgBoxStyle.Critical, Me.ProductName)
-            FlagError = False
+            MsgBox("USB Programmer not found !", MsgBoxStyle.Critical, Me.ProductName)
             Exit Sub
         End If
 
-        ErrStr = "More than one USB Programmer connected !"
         ' With several programmers ComPgm would point at whichever one WMI listed last, so the
         ' form refuses to pick one.
         If LoopCounter > 1 Then
-            MsgBox(ErrStr, MsgBoxStyle.Critical, Me.ProductName)
-            FlagError = False
+            MsgBox("More than one USB Programmer connected !", MsgBoxStyle.Critical, Me.ProductName)
             Exit Sub
         End If
 
@@ -106,7 +99,6 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
 
         Catch ex As Exception
             MsgBox("USB Programmer is busy ! ", MsgBoxStyle.Critical, Me.ProductName)
-            FlagError = False
             ' With the port closed nothing can be read or written, so the load stops here.
             Button_Read_Setttings.Enabled = False
             Button_Write_Settings.Enabled = False
