@@ -356,12 +356,12 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
 
     ' Close Serial Port
     Private Sub ComPortClose()
-        Dim MyDelegate As System.Threading.Thread
+        Dim CloseThread As System.Threading.Thread
 
         ' Close runs on its own thread because a DataReceived handler waiting in Invoke for the UI
         ' thread would keep a Close made on the UI thread from returning.
-        MyDelegate = New System.Threading.Thread(AddressOf ComPortCloseTr)
-        MyDelegate.Start()
+        CloseThread = New System.Threading.Thread(AddressOf ComPortCloseTr)
+        CloseThread.Start()
 
         PWrComBuf = 0
         PRdComBuf = 0
@@ -381,9 +381,9 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         Dim XSignal As Short
         Dim XGPRSstat As Integer
         Dim XGPRSstat_m As String
-        Dim Serv As Integer
+        Dim Address As Integer
         Dim value As Integer
-        Dim udp_port As Integer
+        Dim WriteAddress As Integer
         Dim check_sum As Integer
         Dim temp_byte As Integer
         Dim j As Integer
@@ -563,30 +563,30 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                     End If
                 Case 5
                     ' Five-character replies are a letter, a two-digit hex address and a two-digit
-                    ' hex value. "R2A3F" gives Serv 42 and value 63, stored at ReadRam(10).
-                    Serv = Val("&H" + Mid(Message, 2, 2))
+                    ' hex value. "R2A3F" gives Address 42 and value 63, stored at ReadRam(10).
+                    Address = Val("&H" + Mid(Message, 2, 2))
                     value = Val("&H" + Mid(Message, 4, 2))
                     ' Page 1 covers addresses 32–255 and is stored shifted down by 32. Page 2 uses
                     ' its own 0–255 index.
-                    If Letter = "R" And Serv >= 32 And Serv <= 255 Then
-                        ReadRam(Serv - 32) = value
+                    If Letter = "R" And Address >= 32 And Address <= 255 Then
+                        ReadRam(Address - 32) = value
                         ' Read progress spans both pages over 478 steps. Page 1 address 255 shows
                         ' 47%, and page 2 address 255 reaches 100%.
-                        ProgressBar1.Value = (Serv - 32) * 100 / (510 - 32)
+                        ProgressBar1.Value = (Address - 32) * 100 / (510 - 32)
 
                     End If
 
-                    If Letter = "r" And Serv >= 0 And Serv <= 255 Then
-                        ReadRamPage2(Serv) = value
-                        ProgressBar1.Value = (Serv + 256 - 32 - 1) * 100 / (510 - 32)
+                    If Letter = "r" And Address >= 0 And Address <= 255 Then
+                        ReadRamPage2(Address) = value
+                        ProgressBar1.Value = (Address + 256 - 32 - 1) * 100 / (510 - 32)
                     End If
 
-                    If Letter = "W" And Serv >= 32 And Serv <= 255 Then
-                        ProgressBar1.Value = (Serv - 32) * 100 / (375 - 32)
+                    If Letter = "W" And Address >= 32 And Address <= 255 Then
+                        ProgressBar1.Value = (Address - 32) * 100 / (375 - 32)
                     End If
 
-                    If Letter = "w" And Serv >= 0 And Serv <= 255 Then
-                        ProgressBar1.Value = (Serv + 212) * 100 / (375 - 32)
+                    If Letter = "w" And Address >= 0 And Address <= 255 Then
+                        ProgressBar1.Value = (Address + 212) * 100 / (375 - 32)
                     End If
 
                     ' "rFF" answers the last read request queued after "U", so it marks the end of
@@ -606,35 +606,35 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
                         ' 0–131 are sent, but the checksum covers both whole pages, including the
                         ' bytes not sent.
                         check_sum = 0
-                        udp_port = 32
-                        While udp_port <= 240
-                            temp_byte = Val("&H" + WriteRam(udp_port - 32))
+                        WriteAddress = 32
+                        While WriteAddress <= 240
+                            temp_byte = Val("&H" + WriteRam(WriteAddress - 32))
                             check_sum += temp_byte
                             ' Each WriteRam and WriteRamPage2 entry is concatenated as it stands,
                             ' so it must hold exactly two hex digits.
-                            Send_Message(Hex(udp_port).PadLeft(2, "0"c) + WriteRam(udp_port - 32) + "W")
-                            udp_port += 1
+                            Send_Message(Hex(WriteAddress).PadLeft(2, "0"c) + WriteRam(WriteAddress - 32) + "W")
+                            WriteAddress += 1
                         End While
-                        udp_port = 241
-                        While udp_port <= 255
-                            temp_byte = Val("&H" + WriteRam(udp_port - 32))
+                        WriteAddress = 241
+                        While WriteAddress <= 255
+                            temp_byte = Val("&H" + WriteRam(WriteAddress - 32))
                             check_sum += temp_byte
-                            udp_port += 1
-                        End While
-
-                        udp_port = 0
-                        While udp_port <= 131
-                            temp_byte = Val("&H" + WriteRamPage2(udp_port))
-                            check_sum += temp_byte
-                            Send_Message(Hex(udp_port).PadLeft(2, "0"c) + WriteRamPage2(udp_port) + "w")
-                            udp_port += 1
+                            WriteAddress += 1
                         End While
 
-                        udp_port = 132
-                        While udp_port <= 255
-                            temp_byte = Val("&H" + WriteRamPage2(udp_port))
+                        WriteAddress = 0
+                        While WriteAddress <= 131
+                            temp_byte = Val("&H" + WriteRamPage2(WriteAddress))
                             check_sum += temp_byte
-                            udp_port += 1
+                            Send_Message(Hex(WriteAddress).PadLeft(2, "0"c) + WriteRamPage2(WriteAddress) + "w")
+                            WriteAddress += 1
+                        End While
+
+                        WriteAddress = 132
+                        While WriteAddress <= 255
+                            temp_byte = Val("&H" + WriteRamPage2(WriteAddress))
+                            check_sum += temp_byte
+                            WriteAddress += 1
                         End While
 
                         ' Same rule as the password: the bytes plus the checksum sum to 0 mod 256.

@@ -47,7 +47,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     ''' </summary>
     Private Sub Ram2screen()
 
-        Dim Server1_IP_Num As String
+        Dim SMS_Num_Str As String
 
         Dim Apn_Usr_Pass_Str As String
 
@@ -186,65 +186,65 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         ' Each SMS number is 7 bytes shown as 14 hex digits, and the first F digit ends it.
         ' For example, bytes 12 34 5F FF FF FF FF become "12345FFFFFFFFF", and the first F is
         ' at position 6, so the box shows "+12345".
-        Server1_IP_Num = ReadRam(81).ToString("X2") & ReadRam(82).ToString("X2") & ReadRam(83).ToString("X2") & ReadRam(84).ToString("X2") & ReadRam(85).ToString("X2") & ReadRam(86).ToString("X2") & ReadRam(87).ToString("X2")
-        ii = InStr(Server1_IP_Num, "F")
+        SMS_Num_Str = ReadRam(81).ToString("X2") & ReadRam(82).ToString("X2") & ReadRam(83).ToString("X2") & ReadRam(84).ToString("X2") & ReadRam(85).ToString("X2") & ReadRam(86).ToString("X2") & ReadRam(87).ToString("X2")
+        ii = InStr(SMS_Num_Str, "F")
         If ii > 0 Then
             If ii > 1 Then
-                TextBox_SMS_Num1.Text = "+" & Server1_IP_Num.Substring(0, ii - 1)
+                TextBox_SMS_Num1.Text = "+" & SMS_Num_Str.Substring(0, ii - 1)
             Else
                 TextBox_SMS_Num1.Clear()
             End If
         Else
-            TextBox_SMS_Num1.Text = "+" & Server1_IP_Num
+            TextBox_SMS_Num1.Text = "+" & SMS_Num_Str
         End If
 
 
-        Server1_IP_Num = ReadRam(88).ToString("X2") & ReadRam(89).ToString("X2") & ReadRam(90).ToString("X2") & ReadRam(91).ToString("X2") & ReadRam(92).ToString("X2") & ReadRam(93).ToString("X2") & ReadRam(94).ToString("X2")
-        ii = InStr(Server1_IP_Num, "F")
+        SMS_Num_Str = ReadRam(88).ToString("X2") & ReadRam(89).ToString("X2") & ReadRam(90).ToString("X2") & ReadRam(91).ToString("X2") & ReadRam(92).ToString("X2") & ReadRam(93).ToString("X2") & ReadRam(94).ToString("X2")
+        ii = InStr(SMS_Num_Str, "F")
         If ii > 0 Then
             If ii > 1 Then
-                TextBox_SMS_Num2.Text = "+" & Server1_IP_Num.Substring(0, ii - 1)
+                TextBox_SMS_Num2.Text = "+" & SMS_Num_Str.Substring(0, ii - 1)
             Else
                 TextBox_SMS_Num2.Clear()
             End If
         Else
-            TextBox_SMS_Num2.Text = "+" & Server1_IP_Num
+            TextBox_SMS_Num2.Text = "+" & SMS_Num_Str
         End If
 
-        Server1_IP_Num = ReadRam(95).ToString("X2") & ReadRam(96).ToString("X2") & ReadRam(97).ToString("X2") & ReadRam(98).ToString("X2") & ReadRam(99).ToString("X2") & ReadRam(100).ToString("X2") & ReadRam(101).ToString("X2")
-        ii = InStr(Server1_IP_Num, "F")
+        SMS_Num_Str = ReadRam(95).ToString("X2") & ReadRam(96).ToString("X2") & ReadRam(97).ToString("X2") & ReadRam(98).ToString("X2") & ReadRam(99).ToString("X2") & ReadRam(100).ToString("X2") & ReadRam(101).ToString("X2")
+        ii = InStr(SMS_Num_Str, "F")
         If ii > 0 Then
             If ii > 1 Then
-                TextBox_SMS_Num3.Text = "+" & Server1_IP_Num.Substring(0, ii - 1)
+                TextBox_SMS_Num3.Text = "+" & SMS_Num_Str.Substring(0, ii - 1)
             Else
                 TextBox_SMS_Num3.Clear()
             End If
         Else
-            TextBox_SMS_Num3.Text = "+" & Server1_IP_Num
+            TextBox_SMS_Num3.Text = "+" & SMS_Num_Str
         End If
 
-        Server1_IP_Num = ReadRam(102).ToString("X2") & ReadRam(103).ToString("X2") & ReadRam(104).ToString("X2") & ReadRam(105).ToString("X2") & ReadRam(106).ToString("X2") & ReadRam(107).ToString("X2") & ReadRam(108).ToString("X2")
-        ii = InStr(Server1_IP_Num, "F")
+        SMS_Num_Str = ReadRam(102).ToString("X2") & ReadRam(103).ToString("X2") & ReadRam(104).ToString("X2") & ReadRam(105).ToString("X2") & ReadRam(106).ToString("X2") & ReadRam(107).ToString("X2") & ReadRam(108).ToString("X2")
+        ii = InStr(SMS_Num_Str, "F")
         If ii > 0 Then
             If ii > 1 Then
-                TextBox_SMS_Num4.Text = "+" & Server1_IP_Num.Substring(0, ii - 1)
+                TextBox_SMS_Num4.Text = "+" & SMS_Num_Str.Substring(0, ii - 1)
             Else
                 TextBox_SMS_Num4.Clear()
             End If
         Else
-            TextBox_SMS_Num4.Text = "+" & Server1_IP_Num
+            TextBox_SMS_Num4.Text = "+" & SMS_Num_Str
         End If
 
-        Server1_IP_Num = ReadRam(109).ToString("X2") & ReadRam(110).ToString("X2") & ReadRam(111).ToString("X2") & ReadRam(112).ToString("X2") & ReadRam(113).ToString("X2") & ReadRam(114).ToString("X2") & ReadRam(115).ToString("X2")
-        ii = InStr(Server1_IP_Num, "F")
+        SMS_Num_Str = ReadRam(109).ToString("X2") & ReadRam(110).ToString("X2") & ReadRam(111).ToString("X2") & ReadRam(112).ToString("X2") & ReadRam(113).ToString("X2") & ReadRam(114).ToString("X2") & ReadRam(115).ToString("X2")
+        ii = InStr(SMS_Num_Str, "F")
         If ii > 0 Then
             If ii > 1 Then
-                TextBox_SMS_Num5.Text = "+" & Server1_IP_Num.Substring(0, ii - 1)
+                TextBox_SMS_Num5.Text = "+" & SMS_Num_Str.Substring(0, ii - 1)
             Else
                 TextBox_SMS_Num5.Clear()
             End If
         Else
-            TextBox_SMS_Num5.Text = "+" & Server1_IP_Num
+            TextBox_SMS_Num5.Text = "+" & SMS_Num_Str
         End If
 
 

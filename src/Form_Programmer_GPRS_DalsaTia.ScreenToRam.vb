@@ -10,7 +10,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     Dim i As  Int32 = 0
     Dim TempInt32 as Int32
     Dim TempStrArr As String()
-    Dim TempStr6 As String
+    Dim TempHex As String
 
     ' The IP and the domain of every server are both written whatever the radio choice, so each
     ' IP box must still hold four dot-separated numbers of 0..255. Fewer parts or non-numbers
@@ -28,13 +28,13 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     ' Ports and test periods are 16-bit values stored low byte first and must be 0..65535.
     ' Example: 5000 = &H1388 gives "88" then "13".
     TempInt32 = Convert.ToInt32(TextBox_Server1_Port.Text)
-    TempStr6 = Hex(TempInt32).PadLeft(4, "0")
-    WriteRam(8) = TempStr6.Substring(2, 2)
-    WriteRam(9) = TempStr6.Substring(0, 2)
+    TempHex = Hex(TempInt32).PadLeft(4, "0")
+    WriteRam(8) = TempHex.Substring(2, 2)
+    WriteRam(9) = TempHex.Substring(0, 2)
     TempInt32 = Convert.ToInt32(TextBox_Server1_Backup_Port.Text)
-    TempStr6 = Hex(TempInt32).PadLeft(4, "0")
-    WriteRam(10) = TempStr6.Substring(2, 2)
-    WriteRam(11) = TempStr6.Substring(0, 2)
+    TempHex = Hex(TempInt32).PadLeft(4, "0")
+    WriteRam(10) = TempHex.Substring(2, 2)
+    WriteRam(11) = TempHex.Substring(0, 2)
     TempStrArr = TextBox_Server2_IP.Text.Split(".")
     WriteRam(12) = Hex(Convert.ToInt32(TempStrArr(0))).PadLeft(2, "0")
     WriteRam(13) = Hex(Convert.ToInt32(TempStrArr(1))).PadLeft(2, "0")
@@ -46,13 +46,13 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     WriteRam(18) = Hex(Convert.ToInt32(TempStrArr(2))).PadLeft(2, "0")
     WriteRam(19) = Hex(Convert.ToInt32(TempStrArr(3))).PadLeft(2, "0")
     TempInt32 = Convert.ToInt32(TextBox_Server2_Port.Text)
-    TempStr6 = Hex(TempInt32).PadLeft(4, "0")
-    WriteRam(20) = TempStr6.Substring(2, 2)
-    WriteRam(21) = TempStr6.Substring(0, 2)
+    TempHex = Hex(TempInt32).PadLeft(4, "0")
+    WriteRam(20) = TempHex.Substring(2, 2)
+    WriteRam(21) = TempHex.Substring(0, 2)
     TempInt32 = Convert.ToInt32(TextBox_Server2_Backup_Port.Text)
-    TempStr6 = Hex(TempInt32).PadLeft(4, "0")
-    WriteRam(22) = TempStr6.Substring(2, 2)
-    WriteRam(23) = TempStr6.Substring(0, 2)
+    TempHex = Hex(TempInt32).PadLeft(4, "0")
+    WriteRam(22) = TempHex.Substring(2, 2)
+    WriteRam(23) = TempHex.Substring(0, 2)
     ' Builds a flag byte. Checked is True = -1 in VB, so negating it yields 1. Bits 7..2 are the
     ' enable and SMS option flags, and bit 1 is the protocol index. The protocol index must be 0
     ' or 1, or it carries into bit 2. Example: Server1 and Server2 enabled with protocol index 1
@@ -65,13 +65,13 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     TempInt32 = ComboBox_Server1_Test_Period_Qualifier.SelectedIndex * 64 + ComboBox_Server2_Test_Period_Qualifier.SelectedIndex * 16 + IIf(RadioButton_Server1_Domain.Checked, 8, 0) + IIf(RadioButton_Server1_Backup_Domain.Checked, 4, 0) + IIf(RadioButton_Server2_Domain.Checked, 2, 0) + IIf(RadioButton_Server2_Backup_Domain.Checked, 1, 0)
     WriteRam(25) = Hex(TempInt32).PadLeft(2, "0")
     TempInt32 = Convert.ToInt32(TextBox_Server1_Test_Period.Text)
-    TempStr6 = Hex(TempInt32).PadLeft(4, "0")
-    WriteRam(26) = TempStr6.Substring(2, 2)
-    WriteRam(27) = TempStr6.Substring(0, 2)
+    TempHex = Hex(TempInt32).PadLeft(4, "0")
+    WriteRam(26) = TempHex.Substring(2, 2)
+    WriteRam(27) = TempHex.Substring(0, 2)
     TempInt32 = Convert.ToInt32(TextBox_Server2_Test_Period.Text)
-    TempStr6 = Hex(TempInt32).PadLeft(4, "0")
-    WriteRam(28) = TempStr6.Substring(2, 2)
-    WriteRam(29) = TempStr6.Substring(0, 2)
+    TempHex = Hex(TempInt32).PadLeft(4, "0")
+    WriteRam(28) = TempHex.Substring(2, 2)
+    WriteRam(29) = TempHex.Substring(0, 2)
     ' The padded, uppercased value is written back to the box so the screen matches what is
     ' sent. Only the first four characters are stored.
     TextBox_Account_Number_m.Text = TextBox_Account_Number_m.Text.ToUpper

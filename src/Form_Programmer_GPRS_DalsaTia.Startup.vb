@@ -25,7 +25,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
     ''' </summary>
     Private Sub Form_Programmer_Radina_P2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
-        Dim LoopCounter As Integer
+        Dim ComPortPGMCounter As Integer
         Dim WMIObject As Management.ManagementObject
 
         ' This forces en-US culture on this thread, so culture-dependent number and text
@@ -43,7 +43,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
             My.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Brirobex-bg Programmer_GPRS_DALSATIA")
         End If
 
-        LoopCounter = 0
+        ComPortPGMCounter = 0
 
         Dim NewDeviceSearcher As New Management.ManagementObjectSearcher("Select * from Win32_SerialPort")
         Dim NewDeviceCollection As Management.ManagementObjectCollection = NewDeviceSearcher.Get()
@@ -52,7 +52,7 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
             ' Both the description and the first 21 characters of the PNP id must match; the id
             ' prefix is exactly 21 characters long, so any instance suffix after it is ignored.
             If ((WMIObject("Description") = "Brirobex-bg Programmer") And (Mid(WMIObject("PNPDeviceID"), 1, 21) = "USB\VID_04D8&PID_494B")) Then
-                LoopCounter += 1
+                ComPortPGMCounter += 1
                 ' Holds the last match only, so it is used only when exactly one programmer was
                 ' found.
                 ComPgm = WMIObject("DeviceID")
@@ -62,14 +62,14 @@ Partial Public Class Form_Programmer_GPRS_DalsaTia
         NewDeviceSearcher.Dispose()
 
         ' With no programmer found the load stops here, before the port is configured or opened.
-        If LoopCounter = 0 Then
+        If ComPortPGMCounter = 0 Then
             MsgBox("USB Programmer not found !", MsgBoxStyle.Critical, Me.ProductName)
             Exit Sub
         End If
 
         ' With several programmers ComPgm would point at whichever one WMI listed last, so the
         ' form refuses to pick one.
-        If LoopCounter > 1 Then
+        If ComPortPGMCounter > 1 Then
             MsgBox("More than one USB Programmer connected !", MsgBoxStyle.Critical, Me.ProductName)
             Exit Sub
         End If
